@@ -43,9 +43,9 @@ Public Class ArrayMaker
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles convert_btn.Click
         'Assuming that you're in an array
         If output_box.Text.EndsWith("};") Then
-            ' Trims the last three characters and adds a comma so appended rows continue the
-            ' existing array.
-            output_box.Text = output_box.Text.Remove(output_box.Text.Length - 3)
+            ' Trims the closing CrLf and "};" (4 characters) and adds a comma so appended rows
+            ' continue the existing array.
+            output_box.Text = output_box.Text.Remove(output_box.Text.Length - 4)
             output_box.Text = output_box.Text.Insert(output_box.Text.Length, "," & vbCrLf)
         End If
         Dim MyString As String = "Not assigned."
