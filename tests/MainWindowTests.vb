@@ -1,0 +1,44 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+'J1 and J4: the start and the way between MainWindow and the tools, through the program's default instances.
+Public Class MainWindowTests
+    Implements IDisposable
+
+    Private ReadOnly Forms As Global.svrmgr.My.MyProject.MyForms = Global.svrmgr.My.MyProject.Forms
+
+    <Fact>
+    Public Sub J1_StartShowsMainWindowWhoseButtonsOpenBothTools()
+        Dim app = Global.svrmgr.My.MyProject.Application
+        Dim base = GetType(ApplicationServices.WindowsFormsApplicationBase)
+        base.GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(app, Nothing)
+        Assert.Same(Forms.MainWindow, base.GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(app))
+
+        Forms.MainWindow.Show()
+        Forms.MainWindow.arraymaker_btn.PerformClick()
+        Assert.True(Forms.ArrayMaker.Visible)
+        Assert.False(Forms.MainWindow.Visible)
+
+        Forms.MainWindow.Show()
+        Forms.MainWindow.ccg_btn.PerformClick()
+        Assert.True(Forms.CCG.Visible)
+        Assert.True(Forms.MainWindow.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub J4_ClosingArrayMakerShowsMainWindowAgain()
+        Forms.MainWindow.Show()
+        Forms.MainWindow.arraymaker_btn.PerformClick()
+        Assert.False(Forms.MainWindow.Visible)
+
+        Forms.ArrayMaker.Close()
+        Assert.True(Forms.MainWindow.Visible)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Forms.CCG.Dispose()
+        Forms.ArrayMaker.Dispose()
+        Forms.MainWindow.Dispose()
+    End Sub
+End Class
