@@ -22,7 +22,7 @@ Public Class CCGTests
 
     Private Sub ScrollAlphaTo(ByVal value As Integer)
         Generator.APLHA_BAR.Value = value
-        Generator.APLHA_BAR.GetType().GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Generator.APLHA_BAR, {EventArgs.Empty})
+        Generator.APLHA_BAR.GetType().GetMethod("OnScroll", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Generator.APLHA_BAR, {EventArgs.Empty})
     End Sub
 
     <Fact>
@@ -66,7 +66,7 @@ Public Class CCGTests
         Generator.ColorName_TB.Text = "sky"
         For Each box In {Generator.DEFINE_TB, Generator.EMBED_TB, Generator.HEXCODE_TB, Generator.RGB_TB}
             Clipboard.Clear()
-            box.GetType().GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0)})
+            box.GetType().GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0)})
             Assert.Equal(box.Text, Clipboard.GetText())
         Next
     End Sub

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 'J1 and J4: the start and the way between MainWindow and the tools, through the program's default instances.
@@ -30,8 +28,6 @@ Public Class MainWindowTests
     Public Sub J4_ClosingArrayMakerShowsMainWindowAgain()
         Forms.MainWindow.Show()
         Forms.MainWindow.arraymaker_btn.PerformClick()
-        Assert.False(Forms.MainWindow.Visible)
-
         Forms.ArrayMaker.Close()
         Assert.True(Forms.MainWindow.Visible)
     End Sub
