@@ -34,9 +34,9 @@ Public Class ArrayMaker
                 End If
             End If
         Next
-        ' Drops the last row's trailing comma and CrLf (3 characters) so "};" follows the final
-        ' entry directly.
-        output_box.Text = output_box.Text.Remove(output_box.Text.Length - 3)
+        ' Drops the last row's trailing comma and CrLf (3 characters), when a row was written, so
+        ' "};" follows the final entry directly.
+        If output_box.Text.EndsWith("," & vbCrLf) Then output_box.Text = output_box.Text.Remove(output_box.Text.Length - 3)
         output_box.AppendText(vbCrLf & "};")
     End Sub
     'MODE 1: Append (Removes LAST [};])
@@ -70,7 +70,7 @@ Public Class ArrayMaker
                 End If
             End If
         Next
-        output_box.Text = output_box.Text.Remove(output_box.Text.Length - 3)
+        If output_box.Text.EndsWith("," & vbCrLf) Then output_box.Text = output_box.Text.Remove(output_box.Text.Length - 3)
         output_box.AppendText(vbCrLf & "};")
     End Sub
     

@@ -43,6 +43,10 @@ Public Class ArrayMakerTests
     <Fact>
     Public Sub AppendOntoTextWithoutArrayEndAddsRowsAndEnd()
         Maker.output_box.Text = ""
+        Maker.input_box.Text = "No separator here"
+        Maker.convert_btn.PerformClick()
+        Assert.Equal(vbCrLf & "};", Maker.output_box.Text)
+        Maker.output_box.Text = ""
         Maker.input_box.Text = "Soda can - 1200$"
         Maker.convert_btn.PerformClick()
         Assert.Equal(vbTab & "{ ""Soda can "" ,  1200 }" & vbCrLf & "};", Maker.output_box.Text)
