@@ -2,7 +2,7 @@ Public Class ArrayMaker
 
 
     'MODE 2: Replace (Clears the output first)
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clear_btn.Click
+    Private Sub clear_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clear_btn.Click
         output_box.Text = ""
         output_box.AppendText("new MyArray[][] =" & vbCrLf & "{" & vbCrLf)
         Dim MyString As String = "Not assigned."
@@ -28,9 +28,9 @@ Public Class ArrayMaker
                     MyInt = MyInt.Replace(chr, "")
                 Next
                 If output_combo.SelectedIndex = 0 Then
-                    output_box.AppendText(Chr(9) & "{ " & Chr(34) & MyString & Chr(34) & " , " & MyInt & " }," & vbCrLf)
+                    output_box.AppendText(vbTab & "{ " & ControlChars.Quote & MyString & ControlChars.Quote & " , " & MyInt & " }," & vbCrLf)
                 ElseIf output_combo.SelectedIndex = 1 Then
-                    output_box.AppendText(Chr(9) & "{ " & MyInt & " , " & Chr(34) & MyString & Chr(34) & " }," & vbCrLf)
+                    output_box.AppendText(vbTab & "{ " & MyInt & " , " & ControlChars.Quote & MyString & ControlChars.Quote & " }," & vbCrLf)
                 End If
             End If
         Next
@@ -40,7 +40,7 @@ Public Class ArrayMaker
         output_box.AppendText(vbCrLf & "};")
     End Sub
     'MODE 1: Append (Removes LAST [};])
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles convert_btn.Click
+    Private Sub convert_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles convert_btn.Click
         'Assuming that you're in an array
         If output_box.Text.EndsWith("};") Then
             ' Trims the closing CrLf and "};" (4 characters) and adds a comma so appended rows
@@ -64,9 +64,9 @@ Public Class ArrayMaker
                     MyInt = MyInt.Replace(chr, "")
                 Next
                 If output_combo.SelectedIndex = 0 Then
-                    output_box.AppendText(Chr(9) & "{ " & Chr(34) & MyString & Chr(34) & " , " & MyInt & " }," & vbCrLf)
+                    output_box.AppendText(vbTab & "{ " & ControlChars.Quote & MyString & ControlChars.Quote & " , " & MyInt & " }," & vbCrLf)
                 ElseIf output_combo.SelectedIndex = 1 Then
-                    output_box.AppendText(Chr(9) & "{ " & MyInt & " , " & Chr(34) & MyString & Chr(34) & " }," & vbCrLf)
+                    output_box.AppendText(vbTab & "{ " & MyInt & " , " & ControlChars.Quote & MyString & ControlChars.Quote & " }," & vbCrLf)
                 End If
             End If
         Next
