@@ -1,5 +1,5 @@
 Public Class CCG
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub CCG_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Focus() 'force focus kills the mousescroll update
     End Sub
 
@@ -31,12 +31,12 @@ Public Class CCG
         DEFINE_TB.DeselectAll()
     End Sub
 
-    Private Sub HEX_TB_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HEXCODE_TB.MouseDoubleClick
+    Private Sub HEXCODE_TB_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HEXCODE_TB.MouseDoubleClick
         HEXCODE_TB.SelectAll()
         HEXCODE_TB.Copy()
         HEXCODE_TB.DeselectAll()
     End Sub
-    Private Sub EMB_TB_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles EMBED_TB.MouseDoubleClick
+    Private Sub EMBED_TB_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles EMBED_TB.MouseDoubleClick
         EMBED_TB.SelectAll()
         EMBED_TB.Copy()
         EMBED_TB.DeselectAll()
