@@ -1,4 +1,4 @@
-'J2 and J3, then the rules that each row rests on.
+'Convert (Replace) and Convert (Append), then the rules that each row rests on.
 Public Class ArrayMakerTests
     Implements IDisposable
 
@@ -11,7 +11,7 @@ Public Class ArrayMakerTests
     End Sub
 
     <Fact>
-    Public Sub J2_ReplaceWritesTheWholeArray()
+    Public Sub ReplaceWritesTheWholeArray()
         Maker.input_box.Text = "Soda can - 1200$" & vbCrLf & "Trollface - 9,999,999$"
         Maker.clear_btn.PerformClick()
         Assert.Equal("new MyArray[][] =" & vbCrLf & "{" & vbCrLf &
@@ -20,7 +20,7 @@ Public Class ArrayMakerTests
     End Sub
 
     <Fact>
-    Public Sub J3_AppendJoinsTheRowsToTheExistingArray()
+    Public Sub AppendJoinsTheRowsToTheExistingArray()
         Maker.input_box.Text = "Soda can - 1200$"
         Maker.clear_btn.PerformClick()
         Maker.input_box.Text = "Gold Foil - 50$"

@@ -1,4 +1,4 @@
-'J5 to J8: the Color code generator's boxes, opacity and clipboard.
+'The Color code generator's boxes, opacity and clipboard.
 Public Class CCGTests
     Implements IDisposable
 
@@ -26,7 +26,7 @@ Public Class CCGTests
     End Sub
 
     <Fact>
-    Public Sub J5_PickColorFillsSwatchNameAndBoxes()
+    Public Sub PickColorFillsSwatchNameAndBoxes()
         Generator.APLHA_BAR.Value = 200
         PickColor(Color.FromArgb(255, 8, 0))
         Assert.Equal(Color.FromArgb(255, 8, 0).ToArgb(), Generator.PictureBox1.BackColor.ToArgb())
@@ -39,7 +39,7 @@ Public Class CCGTests
     End Sub
 
     <Fact>
-    Public Sub J6_NameFollowsIntoDefinesAndEmptyNameKeepsThem()
+    Public Sub NameFollowsIntoDefinesAndEmptyNameKeepsThem()
         Generator.ColorName_TB.Text = "sky"
         Assert.Equal("#define COL_SKY 0xFFFFFFFF", Generator.DEFINE_TB.Text)
         Assert.Equal("#define EMBED_SKY {FFFFFF}", Generator.EMBED_TB.Text)
@@ -49,7 +49,7 @@ Public Class CCGTests
     End Sub
 
     <Fact>
-    Public Sub J7_TransparencySetsAlphaAndPreviewOpacity()
+    Public Sub TransparencySetsAlphaAndPreviewOpacity()
         ScrollAlphaTo(128)
         Assert.Equal("0xFFFFFF80", Generator.HEXCODE_TB.Text)
         Assert.Equal("#define COL_WHITE 0xFFFFFF80", Generator.DEFINE_TB.Text)
@@ -62,7 +62,7 @@ Public Class CCGTests
     End Sub
 
     <Fact>
-    Public Sub J8_DoubleClickCopiesEachCodeBox()
+    Public Sub DoubleClickCopiesEachCodeBox()
         Generator.ColorName_TB.Text = "sky"
         For Each box In {Generator.DEFINE_TB, Generator.EMBED_TB, Generator.HEXCODE_TB, Generator.RGB_TB}
             Clipboard.Clear()

@@ -1,13 +1,13 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-'J1 and J4: the start and the way between MainWindow and the tools, through the program's default instances.
+'The start and the way between MainWindow and the tools, through the program's default instances.
 Public Class MainWindowTests
     Implements IDisposable
 
     Private ReadOnly Forms As Global.svrmgr.My.MyProject.MyForms = Global.svrmgr.My.MyProject.Forms
 
     <Fact>
-    Public Sub J1_StartShowsMainWindowWhoseButtonsOpenBothTools()
+    Public Sub StartShowsMainWindowWhoseButtonsOpenBothTools()
         Dim app = Global.svrmgr.My.MyProject.Application
         Dim base = GetType(ApplicationServices.WindowsFormsApplicationBase)
         base.GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(app, Nothing)
@@ -25,7 +25,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub J4_ClosingArrayMakerShowsMainWindowAgain()
+    Public Sub ClosingArrayMakerShowsMainWindowAgain()
         Forms.MainWindow.Show()
         Forms.MainWindow.arraymaker_btn.PerformClick()
         Forms.ArrayMaker.Close()
